@@ -8,7 +8,7 @@ Public Class PrimeNumber
 
         theSieveOfEratosthenes(sieve)
 
-        ' The sieve marks composites True, so negating it means prime.
+        ' The sieve marks non-primes True, so negating it means prime.
         Dim result As Boolean = Not sieve(CInt(checkNumber))
 
         ' CInt(True) is -1 in Visual Basic, so primes return -1 and other numbers 0.
@@ -18,7 +18,9 @@ Public Class PrimeNumber
     Private Shared Sub theSieveOfEratosthenes(ByRef sieve() As Boolean)
         ' エラトステネスの篩によって、0～LimitCount-1の数が素数かどうかを調べる。
 
-        ReDim sieve(LimitCount)
+        ReDim sieve(LimitCount - 1)
+        sieve(0) = True
+        sieve(1) = True
         For i = 2 To LimitCount - 1
             If Not sieve(i) Then
                 Dim j As Integer
